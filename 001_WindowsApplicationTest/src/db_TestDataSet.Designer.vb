@@ -10,7 +10,7 @@ Option Explicit On
  Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
  Global.System.Xml.Serialization.XmlRootAttribute("db_TestDataSet"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
-Public Class db_TestDataSet
+Partial Public Class db_TestDataSet
     Inherits Global.System.Data.DataSet
     
     Private tableT_Test1 As T_Test1DataTable
@@ -308,7 +308,7 @@ Public Class db_TestDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class T_Test1DataTable
+    Partial Public Class T_Test1DataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Test1Row)
         
         Private columnID1 As Global.System.Data.DataColumn
@@ -599,7 +599,7 @@ Public Class db_TestDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class T_Test2DataTable
+    Partial Public Class T_Test2DataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Test2Row)
         
         Private columnCityID As Global.System.Data.DataColumn
@@ -875,7 +875,7 @@ Public Class db_TestDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class T_Test1Row
+    Partial Public Class T_Test1Row
         Inherits Global.System.Data.DataRow
         
         Private tableT_Test1 As T_Test1DataTable
@@ -967,7 +967,7 @@ Public Class db_TestDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class T_Test2Row
+    Partial Public Class T_Test2Row
         Inherits Global.System.Data.DataRow
         
         Private tableT_Test2 As T_Test2DataTable
