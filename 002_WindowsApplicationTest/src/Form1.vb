@@ -8,6 +8,9 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the grid's empty new row turns into a pending row that stops the grid showing
+        ' the rows of later fills; Add makes new rows there.
+        T_Test1DataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         ' The city table is filled first so the city lists already have items when person rows
         ' bind.
         Me.T_Test2TableAdapter.Fill(Me.Db_TestDataSet.T_Test2)

@@ -10,6 +10,8 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' As on Form1: under Mono the navigator's Add item makes the new rows.
+        T_Test2DataGridView.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.T_Test2TableAdapter.Fill(Me.Db_TestDataSet.T_Test2)
         My.Forms.Form1.T_Test2TableAdapter.Fill(My.Forms.Form1.Db_TestDataSet.T_Test2)
 
