@@ -47,6 +47,8 @@ Public Class Form1
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         T_Test1BindingSource.AddNew()
+        ' Mono's BindingSource stays on the current row; the new row is the last.
+        T_Test1BindingSource.MoveLast()
 
     End Sub
 
