@@ -8,7 +8,7 @@ Public MustInherit Class ProgramTest
     Implements IDisposable
 
     Protected Sub New()
-        Execute("DELETE FROM T_Test1; DELETE FROM T_Test2; " &
+        Execute("TRUNCATE TABLE T_Test1; TRUNCATE TABLE T_Test2; " &
                 "INSERT INTO T_Test2 (CityID, CityName) VALUES (1, 'Taipei'), (2, 'Tainan'); " &
                 "INSERT INTO T_Test1 (ID1, Name1, CityID) VALUES (1, 'Amy', 1), (2, 'Ben', 2), (3, 'Cai', 1), (4, 'Amy', 2)")
     End Sub
@@ -59,6 +59,12 @@ Public MustInherit Class ProgramTest
         control.Text = text
     End Sub
 
+    ''' <summary>Clicks a button as a person would: the focus moves to it first.</summary>
+    Protected Shared Sub Click(button As Button)
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
     ''' <summary>
     ''' Clicks a button that opens a modal window, runs handle on that window while it is open,
     ''' then closes it.
@@ -81,7 +87,7 @@ Public MustInherit Class ProgramTest
                     dialog.Close()
                 End Sub
             timer.Start()
-            button.PerformClick()
+            Click(button)
         End Using
         If failure IsNot Nothing Then Throw New Exception("In the dialog: " & failure.Message, failure)
         Assert.True(handled, button.Text & " opened no window")
