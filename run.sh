@@ -33,11 +33,11 @@ start_display() {
     local n=99
     while [ -e /tmp/.X11-unix/X$n ]; do n=$((n + 1)); done
     Xvfb :$n -screen 0 1024x768x24 -nolisten tcp >/dev/null 2>&1 &
+    trap "kill $!" EXIT
     for _ in $(seq 50); do [ -S /tmp/.X11-unix/X$n ] && break; sleep 0.2; done
     export DISPLAY=:$n
 }
 
-export MONO_IOMAP=all
 start_database
 case "${1:-}" in
     test)
@@ -45,7 +45,8 @@ case "${1:-}" in
         start_display
         out=$root/tests/bin/Debug/net48
         status=0
-        mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+        packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+        mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
             "$out/WindowsApplicationTest.Tests.dll" -xml "$out/TestResults.xml" -noshadow -parallel none || status=$?
         sed -n 's/.*<assembly [^>]* passed="\([0-9]*\)" failed="\([0-9]*\)".*/\1 passed, \2 failed/p' "$out/TestResults.xml"
         exit $status ;;
