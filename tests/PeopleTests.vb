@@ -52,15 +52,20 @@ Public Class PeopleTests
         Assert.Equal(before, People())
 
         ' An ID that only the database holds (the grid shows a search result): the database refuses it.
-        form.Button9.PerformClick()
-        form.ComboBox1.Text = "Name"
-        form.TextBox1.Text = "Cai"
+        OpenFind(form, "Name", "Cai")
         form.Button10.PerformClick()
         form.Button5.PerformClick()
         Type(form.ID1TextBox, "1")
         Type(form.Name1TextBox, "Dan")
         Assert.Equal("Please Take sure ?", MessageOf(form.Button6))
         Assert.Equal(before, People())
+    End Sub
+
+    ''' <summary>Clicks Find and fills in the search panel.</summary>
+    Private Shared Sub OpenFind(form As WindowsApplication_Test.Form1, field As String, text As String)
+        form.Button9.PerformClick()
+        form.ComboBox1.Text = field
+        form.TextBox1.Text = text
     End Sub
 
     <Theory>
@@ -70,10 +75,8 @@ Public Class PeopleTests
     Public Sub FindNowShowsOnlyTheMatchingPeople(field As String, text As String, names As String)
         Dim form = ShownForm1()
 
-        form.Button9.PerformClick()
+        OpenFind(form, field, text)
         Assert.True(form.GroupBox1.Visible)
-        form.ComboBox1.Text = field
-        form.TextBox1.Text = text
         form.Button10.PerformClick()
 
         Assert.Equal(names.Split(","c), Column(form.T_Test1DataGridView, 1))
@@ -83,9 +86,7 @@ Public Class PeopleTests
     Public Sub FindNowWithAnIdThatIsNoNumberShowsTheErrorAndKeepsTheRows()
         Dim form = ShownForm1()
 
-        form.Button9.PerformClick()
-        form.ComboBox1.Text = "ID"
-        form.TextBox1.Text = "two"
+        OpenFind(form, "ID", "two")
 
         Assert.Contains("two", MessageOf(form.Button10))
         Assert.Equal(4, Column(form.T_Test1DataGridView, 1).Count)
@@ -95,9 +96,7 @@ Public Class PeopleTests
     Public Sub UpdateAndCloseBringAllPeopleBack()
         Dim form = ShownForm1()
 
-        form.Button9.PerformClick()
-        form.ComboBox1.Text = "Name"
-        form.TextBox1.Text = "Ben"
+        OpenFind(form, "Name", "Ben")
         form.Button10.PerformClick()
         Assert.Single(Column(form.T_Test1DataGridView, 1))
         form.Button11.PerformClick()
