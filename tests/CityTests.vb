@@ -5,7 +5,6 @@ Public Class CityTests
     <Fact>
     Public Sub SavedCitiesReachTheDatabaseAndForm1()
         Dim form = ShownForm1()
-        Dim cities = Function() form.CityIDComboBox.Items.Cast(Of Object)().Select(Function(item) form.CityIDComboBox.GetItemText(item)).ToList()
 
         ClickToDialog(form.Button8,
             Sub(dialog)
@@ -18,7 +17,7 @@ Public Class CityTests
                 grid.CurrentCell.Value = "Kaohsiung"
                 editor.T_Test2BindingNavigatorSaveItem.PerformClick()
                 Assert.Equal({"1|Taipei", "2|Tainan", "3|Kaohsiung"}, Query("SELECT CityID, CityName FROM T_Test2 ORDER BY CityID"))
-                Assert.Equal({"Taipei", "Tainan", "Kaohsiung"}, cities())
+                Assert.Equal({"Taipei", "Tainan", "Kaohsiung"}, Cities(form))
 
                 editor.T_Test2BindingSource.Position = 2
                 editor.BindingNavigatorDeleteItem.PerformClick()
@@ -26,6 +25,6 @@ Public Class CityTests
             End Sub)
 
         Assert.Equal({"1|Taipei", "2|Tainan"}, Query("SELECT CityID, CityName FROM T_Test2 ORDER BY CityID"))
-        Assert.Equal({"Taipei", "Tainan"}, cities())
+        Assert.Equal({"Taipei", "Tainan"}, Cities(form))
     End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class Form1Tests
 
         Assert.Equal({"Amy", "Ben", "Cai", "Amy"}, Column(form.T_Test1DataGridView, 1))
         Assert.Equal({"1", "2", "1", "2"}, Column(form.T_Test1DataGridView, 2))
-        Assert.Equal({"Taipei", "Tainan"}, form.CityIDComboBox.Items.Cast(Of Object)().Select(Function(item) form.CityIDComboBox.GetItemText(item)))
+        Assert.Equal({"Taipei", "Tainan"}, Cities(form))
         Assert.False(form.GroupBox1.Visible)
         Assert.False(form.Button14.Visible)
     End Sub

@@ -48,6 +48,11 @@ Public MustInherit Class ProgramTest
         Return form
     End Function
 
+    ''' <summary>The names in Form1's city list.</summary>
+    Protected Shared Function Cities(form As WindowsApplication_Test.Form1) As List(Of String)
+        Return form.CityIDComboBox.Items.Cast(Of Object)().Select(Function(item) form.CityIDComboBox.GetItemText(item)).ToList()
+    End Function
+
     ''' <summary>The values of one column of a grid's rows.</summary>
     Protected Shared Function Column(grid As DataGridView, index As Integer) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) row.Cells(index).Value.ToString()).ToList()
