@@ -48,7 +48,7 @@ Public Class PeopleTests
         ' No ID: the DataSet refuses the row.
         form.Button5.PerformClick()
         Type(form.Name1TextBox, "Dan")
-        Assert.Equal("Please Take sure ?", MessageOf(form.Button6))
+        Assert.Equal("Please Take sure ?" & vbCrLf & "Column 'ID1' does not allow nulls.", MessageOf(form.Button6))
         Assert.Equal(before, People())
 
         ' An ID that only the database holds (the grid shows a search result): the database refuses it.
@@ -57,7 +57,7 @@ Public Class PeopleTests
         form.Button5.PerformClick()
         Type(form.ID1TextBox, "1")
         Type(form.Name1TextBox, "Dan")
-        Assert.Equal("Please Take sure ?", MessageOf(form.Button6))
+        Assert.Contains("Duplicate entry '1'", MessageOf(form.Button6))
         Assert.Equal(before, People())
     End Sub
 

@@ -68,7 +68,7 @@ Public Class Form1
             Me.TableAdapterManager.UpdateAll(Me.Db_TestDataSet)
 
         Catch ex As Exception
-            MessageBox.Show("Please Take sure ?")
+            MessageBox.Show("Please Take sure ?" & vbCrLf & ex.Message)
         End Try
     End Sub
 
