@@ -25,7 +25,7 @@ start_database() {
     sql -e "CREATE DATABASE IF NOT EXISTS db_Test;
         CREATE USER IF NOT EXISTS 'db_Test'@'localhost' IDENTIFIED BY 'db_Test';
         GRANT ALL ON db_Test.* TO 'db_Test'@'localhost';"
-    sql db_Test < "$root/001_WindowsApplicationTest/src/db_Test.sql"
+    sql db_Test < "$root/src/db_Test.sql"
 }
 
 start_display() {
@@ -51,8 +51,8 @@ case "${1:-}" in
         sed -n 's/.*<assembly [^>]* passed="\([0-9]*\)" failed="\([0-9]*\)".*/\1 passed, \2 failed/p' "$out/TestResults.xml"
         exit $status ;;
     start)
-        dotnet build "$root/002_WindowsApplicationTest/src/WindowsApplicationTest.vbproj" -nologo -v quiet
-        exec mono "$root/002_WindowsApplicationTest/src/bin/Debug/net48/WindowsApplicationTest.exe" ;;
+        dotnet build "$root/src/WindowsApplicationTest.vbproj" -nologo -v quiet
+        exec mono "$root/src/bin/Debug/net48/WindowsApplicationTest.exe" ;;
     *)
         echo "usage: bash run.sh test|start" >&2
         exit 2 ;;
