@@ -53,10 +53,10 @@ Partial Class Form1
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.Button14 = New System.Windows.Forms.Button()
-        Me.FillBy101ToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.FillByName1ToolStrip = New System.Windows.Forms.ToolStrip()
         Me.Name1ToolStripLabel = New System.Windows.Forms.ToolStripLabel()
         Me.Name1ToolStripTextBox = New System.Windows.Forms.ToolStripTextBox()
-        Me.FillBy101ToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.FillByName1ToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewComboBoxColumn()
@@ -68,7 +68,7 @@ Partial Class Form1
         CType(Me.T_Test2BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.T_Test1DataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
-        Me.FillBy101ToolStrip.SuspendLayout()
+        Me.FillByName1ToolStrip.SuspendLayout()
         Me.SuspendLayout()
         '
         'ID1Label
@@ -322,15 +322,15 @@ Partial Class Form1
         Me.Button14.Text = "Close"
         Me.Button14.UseVisualStyleBackColor = True
         '
-        'FillBy101ToolStrip
+        'FillByName1ToolStrip
         '
-        Me.FillBy101ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Name1ToolStripLabel, Me.Name1ToolStripTextBox, Me.FillBy101ToolStripButton})
-        Me.FillBy101ToolStrip.Location = New System.Drawing.Point(0, 0)
-        Me.FillBy101ToolStrip.Name = "FillBy101ToolStrip"
-        Me.FillBy101ToolStrip.Size = New System.Drawing.Size(625, 25)
-        Me.FillBy101ToolStrip.TabIndex = 19
-        Me.FillBy101ToolStrip.Text = "FillBy101ToolStrip"
-        Me.FillBy101ToolStrip.Visible = False
+        Me.FillByName1ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Name1ToolStripLabel, Me.Name1ToolStripTextBox, Me.FillByName1ToolStripButton})
+        Me.FillByName1ToolStrip.Location = New System.Drawing.Point(0, 0)
+        Me.FillByName1ToolStrip.Name = "FillByName1ToolStrip"
+        Me.FillByName1ToolStrip.Size = New System.Drawing.Size(625, 25)
+        Me.FillByName1ToolStrip.TabIndex = 19
+        Me.FillByName1ToolStrip.Text = "FillByName1ToolStrip"
+        Me.FillByName1ToolStrip.Visible = False
         '
         'Name1ToolStripLabel
         '
@@ -343,12 +343,12 @@ Partial Class Form1
         Me.Name1ToolStripTextBox.Name = "Name1ToolStripTextBox"
         Me.Name1ToolStripTextBox.Size = New System.Drawing.Size(100, 25)
         '
-        'FillBy101ToolStripButton
+        'FillByName1ToolStripButton
         '
-        Me.FillBy101ToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.FillBy101ToolStripButton.Name = "FillBy101ToolStripButton"
-        Me.FillBy101ToolStripButton.Size = New System.Drawing.Size(57, 22)
-        Me.FillBy101ToolStripButton.Text = "FillBy101"
+        Me.FillByName1ToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.FillByName1ToolStripButton.Name = "FillByName1ToolStripButton"
+        Me.FillByName1ToolStripButton.Size = New System.Drawing.Size(57, 22)
+        Me.FillByName1ToolStripButton.Text = "FillBy101"
         '
         'DataGridViewTextBoxColumn1
         '
@@ -381,7 +381,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(625, 407)
-        Me.Controls.Add(Me.FillBy101ToolStrip)
+        Me.Controls.Add(Me.FillByName1ToolStrip)
         Me.Controls.Add(Me.Button14)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Button9)
@@ -408,8 +408,8 @@ Partial Class Form1
         CType(Me.T_Test1DataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        Me.FillBy101ToolStrip.ResumeLayout(False)
-        Me.FillBy101ToolStrip.PerformLayout()
+        Me.FillByName1ToolStrip.ResumeLayout(False)
+        Me.FillByName1ToolStrip.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -441,10 +441,10 @@ Partial Class Form1
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents Button14 As System.Windows.Forms.Button
-    Friend WithEvents FillBy101ToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents FillByName1ToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents Name1ToolStripLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents Name1ToolStripTextBox As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents FillBy101ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FillByName1ToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewComboBoxColumn

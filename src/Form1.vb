@@ -107,21 +107,21 @@ Public Class Form1
 
                     ' CInt throws on empty or non-numeric text; the Catch reports it and the table
                     ' keeps its previous rows.
-                    T_Test1TableAdapter.FillBy102(Db_TestDataSet.T_Test1, CInt(TextBox1.Text))
+                    T_Test1TableAdapter.FillByID1(Db_TestDataSet.T_Test1, CInt(TextBox1.Text))
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
             Case "Name"
                 Try
 
-                    T_Test1TableAdapter.FillBy101(Db_TestDataSet.T_Test1, TextBox1.Text)
+                    T_Test1TableAdapter.FillByName1(Db_TestDataSet.T_Test1, TextBox1.Text)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
             Case "City"
                 Try
 
-                    T_Test1TableAdapter.FillBy103(Db_TestDataSet.T_Test1, TextBox1.Text)
+                    T_Test1TableAdapter.FillByCityName(Db_TestDataSet.T_Test1, TextBox1.Text)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
@@ -134,10 +134,10 @@ Public Class Form1
 
     End Sub
 
-    Private Sub FillBy101ToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles FillBy101ToolStripButton.Click
+    Private Sub FillByName1ToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles FillByName1ToolStripButton.Click
         Try
 
-            Me.T_Test1TableAdapter.FillBy101(Me.Db_TestDataSet.T_Test1, Me.Name1ToolStripTextBox.Text)
+            Me.T_Test1TableAdapter.FillByName1(Me.Db_TestDataSet.T_Test1, Me.Name1ToolStripTextBox.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -73,15 +73,15 @@ Namespace db_TestDataSetTableAdapters
             Return Me.FillAll(dataTable)
         End Function
         
-        Public Function FillBy101(ByVal dataTable As db_TestDataSet.T_Test1DataTable, ByVal Name1 As String) As Integer
+        Public Function FillByName1(ByVal dataTable As db_TestDataSet.T_Test1DataTable, ByVal Name1 As String) As Integer
             Return Me.FillBy(dataTable, "SELECT ID1, Name1, CityID FROM T_Test1 WHERE Name1 = @Name1", New Global.MySqlConnector.MySqlParameter("@Name1", Name1))
         End Function
         
-        Public Function FillBy102(ByVal dataTable As db_TestDataSet.T_Test1DataTable, ByVal ID1 As Integer) As Integer
+        Public Function FillByID1(ByVal dataTable As db_TestDataSet.T_Test1DataTable, ByVal ID1 As Integer) As Integer
             Return Me.FillBy(dataTable, "SELECT ID1, Name1, CityID FROM T_Test1 WHERE ID1 = @ID1", New Global.MySqlConnector.MySqlParameter("@ID1", ID1))
         End Function
         
-        Public Function FillBy103(ByVal dataTable As db_TestDataSet.T_Test1DataTable, ByVal CityName As String) As Integer
+        Public Function FillByCityName(ByVal dataTable As db_TestDataSet.T_Test1DataTable, ByVal CityName As String) As Integer
             Return Me.FillBy(dataTable, "SELECT T_Test1.ID1, T_Test1.Name1, T_Test1.CityID FROM T_Test1 INNER JOIN T_Test2 ON T_Test1.CityID = T_Test2.CityID WHERE T_Test2.CityName = @CityName", New Global.MySqlConnector.MySqlParameter("@CityName", CityName))
         End Function
     End Class
