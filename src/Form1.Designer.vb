@@ -59,7 +59,7 @@ Partial Class Form1
         Me.FillByName1ToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.DataGridViewComboBoxColumn1 = New System.Windows.Forms.DataGridViewComboBoxColumn()
         ID1Label = New System.Windows.Forms.Label()
         Name1Label = New System.Windows.Forms.Label()
         CityIDLabel = New System.Windows.Forms.Label()
@@ -160,7 +160,7 @@ Partial Class Form1
         '
         Me.T_Test1DataGridView.AutoGenerateColumns = False
         Me.T_Test1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.T_Test1DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
+        Me.T_Test1DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewComboBoxColumn1})
         Me.T_Test1DataGridView.DataSource = Me.T_Test1BindingSource
         Me.T_Test1DataGridView.Location = New System.Drawing.Point(74, 164)
         Me.T_Test1DataGridView.Name = "T_Test1DataGridView"
@@ -364,17 +364,17 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn2.HeaderText = "Name1"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
-        'DataGridViewTextBoxColumn3
+        'DataGridViewComboBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "CityID"
-        Me.DataGridViewTextBoxColumn3.DataSource = Me.T_Test2BindingSource
-        Me.DataGridViewTextBoxColumn3.DisplayMember = "CityName"
-        Me.DataGridViewTextBoxColumn3.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
-        Me.DataGridViewTextBoxColumn3.HeaderText = "CityID"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.DataGridViewTextBoxColumn3.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.DataGridViewTextBoxColumn3.ValueMember = "CityID"
+        Me.DataGridViewComboBoxColumn1.DataPropertyName = "CityID"
+        Me.DataGridViewComboBoxColumn1.DataSource = Me.T_Test2BindingSource
+        Me.DataGridViewComboBoxColumn1.DisplayMember = "CityName"
+        Me.DataGridViewComboBoxColumn1.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
+        Me.DataGridViewComboBoxColumn1.HeaderText = "CityID"
+        Me.DataGridViewComboBoxColumn1.Name = "DataGridViewComboBoxColumn1"
+        Me.DataGridViewComboBoxColumn1.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridViewComboBoxColumn1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.DataGridViewComboBoxColumn1.ValueMember = "CityID"
         '
         'Form1
         '
@@ -447,6 +447,6 @@ Partial Class Form1
     Friend WithEvents FillByName1ToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewComboBoxColumn1 As System.Windows.Forms.DataGridViewComboBoxColumn
 
 End Class
